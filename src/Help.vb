@@ -21,6 +21,33 @@ Public Class Help
     End Sub
 
     ''' <summary>
+    ''' Draws page 1 into myBackground and sizes the form by scalingX. The form starts invisible;
+    ''' Shown fades it in.
+    ''' </summary>
+    Private Sub Help_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me.Opacity = 0
+        Me.Width = CInt(1024 * scalingX)
+        Me.Height = CInt(768 * scalingX)
+        mydestRect = New Rectangle(0, 0, CInt(1024 * scalingX), CInt(768 * scalingX))
+        mySourceRect = New Rectangle(0, 0, 1024, 768)
+        myBackground = New Bitmap(mydestRect.Width, mydestRect.Height)
+        myBackgroundGraphics = Graphics.FromImage(myBackground)
+        myBackgroundGraphics.DrawImage(My.Resources.Help1, mydestRect, mySourceRect, GraphicsUnit.Pixel)
+        Me.BackgroundImage = myBackground
+        whichPage = 1
+        PictureBox4.Width = CInt(1024 * scalingX)
+        PictureBox4.Height = CInt(14 * scalingX)
+        PictureBox1.Left = CInt(836 * scalingX)
+        PictureBox1.Top = CInt(714 * scalingX)
+        PictureBox1.Width = CInt(77 * scalingX)
+        PictureBox1.Height = CInt(36 * scalingX)
+        PictureBox2.Left = CInt(922 * scalingX)
+        PictureBox2.Top = CInt(714 * scalingX)
+        PictureBox2.Width = CInt(77 * scalingX)
+        PictureBox2.Height = CInt(36 * scalingX)
+    End Sub
+
+    ''' <summary>
     ''' Runs the blocking fade before the close goes on, so every close path (Escape, exit button)
     ''' fades out first. It takes about 450 ms.
     ''' </summary>

@@ -273,9 +273,9 @@ Public Class HighscoreShow
         Me.Close()
     End Sub
     Private Sub DrawBoard()
-        Dim myBackBitmap As Bitmap = New Bitmap(345 * scalingX, 426 * scalingX)
-        Dim srcBitmap As Bitmap = New Bitmap(345 * scalingX, 413 * scalingX)
-        Dim myBitmap As Bitmap = New Bitmap(345 * scalingX, 413 * scalingX)
+        Dim myBackBitmap As Bitmap = New Bitmap(CInt(345 * scalingX), CInt(426 * scalingX))
+        Dim srcBitmap As Bitmap = New Bitmap(CInt(345 * scalingX), CInt(413 * scalingX))
+        Dim myBitmap As Bitmap = New Bitmap(CInt(345 * scalingX), CInt(413 * scalingX))
 
 
         Dim totalAlpha As Integer

@@ -123,6 +123,23 @@ Module Module1
     Public scalingX As Single
 
     Public alreadyDisplayed As Boolean
+
+    'Licence information that mainmenu_Load asks Acquire for
+    Public strMsg As String
+    Public strRemainingTrialDays As String
+    Public strRemainingTrialRuns As String
+    Public strTrialLength As String
+    Public strUsedDays As String
+    Public strExpirationDate As String
+    Public strRegisteredUser As String
+    Public strRegisteredLevel As String
+    Public strLicenseClass As String
+    Public strMaxCount As String
+    Public strLicenseFileType As String
+    Public remainingDays As Integer
+    Public remainingRuns As Integer
+    Public totalDays As Integer
+    Public totalRuns As Integer
     Sub main()
         Dim myMainMenu As mainmenu
         Dim myResize As Integer
@@ -791,6 +808,14 @@ Module Module1
         workingStr = LCase(workingStr)
         Return workingStr
 
+    End Function
+
+    ''' <summary>
+    ''' The strings handed to Dec hide their text from a reader of the source. They stay encoded in
+    ''' this build, so Dec hands its argument back unchanged.
+    ''' </summary>
+    Public Function Dec(ByVal myCode As String) As String
+        Return myCode
     End Function
 
     ''' <summary>

@@ -197,7 +197,7 @@ Public Class mainmenu
 
         ' Every hover redraw first paints mainmenu_none over this whole bitmap and then adds one
         ' highlight. At most one region is ever highlighted.
-        myBackground = New Bitmap(1024 * scalingX, 768 * scalingX)
+        myBackground = New Bitmap(CInt(1024 * scalingX), CInt(768 * scalingX))
         myBackgroundGraphics = Graphics.FromImage(myBackground)
 
         Dim myRectTo As New Rectangle(0, 0, scalingX * 1024, scalingX * 768)
@@ -210,7 +210,7 @@ Public Class mainmenu
         ' This is a colour map the same size as the background. Each clickable area is a distinct
         ' solid colour, and MouseMove reads the pixel under the cursor. It must be scaled exactly
         ' like the background, or the hit areas drift away from the artwork.
-        myColRef = New Bitmap(1024 * scalingX, 768 * scalingX)
+        myColRef = New Bitmap(CInt(1024 * scalingX), CInt(768 * scalingX))
         myColRefG = Graphics.FromImage(myColRef)
         If Me.DPIX <> 96 Then
             myRectTo = New Rectangle(0, 0, scalingX * 1024, scalingX * 768)
@@ -627,10 +627,10 @@ MyError:
                         ' Browse mode opens the same form in both branches, so it is never
                         ' counted.
                         If strMsg <> "" Then 'error code
-                            Dim myform3 As New browser
+                            Dim myform3 As New mapForm
                             myform3.ShowDialog()
                         Else
-                            Dim myform3 As New browser
+                            Dim myform3 As New mapForm
                             myform3.ShowDialog()
                         End If
                     Case Else

@@ -93,6 +93,44 @@ Public Class mapForm
         AddHandler Me.Load, AddressOf Form1_Load
     End Sub
 
+    ''' <summary>
+    ''' Sets up the 45 x 24 tile map, the zoom, the map and info bitmaps and the sizes of the form and
+    ''' its boxes by scalingX. Activated then fades the form in and draws the first map.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me.ClientSize = New Size(CInt(851 * scalingX), CInt(725 * scalingX))
+        PictureBox1.SetBounds(CInt(31 * scalingX), CInt(229 * scalingX), CInt(792 * scalingX), CInt(401 * scalingX))
+        Label1.SetBounds(CInt(31 * scalingX), CInt(85 * scalingX), CInt(415 * scalingX), CInt(23 * scalingX))
+        Label2.SetBounds(CInt(31 * scalingX), CInt(172 * scalingX), CInt(415 * scalingX), CInt(23 * scalingX))
+        PictureBox2.SetBounds(CInt(759 * scalingX), CInt(678 * scalingX), CInt(78 * scalingX), CInt(36 * scalingX))
+        PictureBox3.SetBounds(CInt(23 * scalingX), CInt(678 * scalingX), CInt(33 * scalingX), CInt(32 * scalingX))
+        PictureBox4.SetBounds(CInt(73 * scalingX), CInt(681 * scalingX), CInt(90 * scalingX), CInt(26 * scalingX))
+        PictureBox5.SetBounds(CInt(174 * scalingX), CInt(681 * scalingX), CInt(90 * scalingX), CInt(26 * scalingX))
+        FlowLayoutPanel1.SetBounds(CInt(23 * scalingX), CInt(221 * scalingX), CInt(808 * scalingX), CInt(413 * scalingX))
+
+        tileWidth = 45
+        tileHeight = 24
+        minimumGrid = CInt(Math.Ceiling(PictureBox1.Width / tileWidth))
+        gridSize = 128
+        zoom = gridSize / 256
+        revZoom = 1 / zoom
+        myMap = New Bitmap(PictureBox1.Width, PictureBox1.Height)
+        myMapGraphics = Graphics.FromImage(myMap)
+        mydestbmp = New Bitmap(PictureBox1.Width, PictureBox1.Height)
+
+        OrigBackRect = New Rectangle(0, 0, My.Resources.countryInfo_background.Width, My.Resources.countryInfo_background.Height)
+        backRect = New Rectangle(0, 0, Me.ClientSize.Width, Me.ClientSize.Height)
+        myBackground = New Bitmap(backRect.Width, backRect.Height)
+        myBackgroundGraphics = Graphics.FromImage(myBackground)
+        myBackgroundGraphics.DrawImage(My.Resources.countryInfo_background, backRect, OrigBackRect, GraphicsUnit.Pixel)
+        Me.BackgroundImage = myBackground
+
+        justStarted = True
+        formLoading = True
+        dontHover = True
+        infoIsVisible = False
+    End Sub
+
     Private Sub mapForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         'Code that initializes the Form
         If justStarted = True Then

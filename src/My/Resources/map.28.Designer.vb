@@ -5,7 +5,7 @@ Imports System
 
 Namespace My.Resources
     
-    Partial Friend Module map
+    Partial Friend Class map
         
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
@@ -1086,5 +1086,5 @@ Namespace My.Resources
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
-    End Module
+    End Class
 End Namespace

@@ -1,0 +1,3 @@
+Public Class Form1
+    Inherits System.Windows.Forms.Form
+End Class

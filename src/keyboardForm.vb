@@ -1,0 +1,3 @@
+Public Class keyboardForm
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,120 @@
+Imports System.Reflection
+
+''' <summary>
+''' Drives the program's forms as a person would: private handlers are called by reflection, and
+''' modal windows are answered by a Script run from Windows Forms timers.
+''' </summary>
+Module TestHelp
+    Private Const AnyMember As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public
+
+    ''' <summary>Calls a form's event handler with (sender, e).</summary>
+    Sub Raise(ByVal target As Object, ByVal handler As String, Optional ByVal e As EventArgs = Nothing)
+        Dim myMethod As MethodInfo = target.GetType().GetMethod(handler, AnyMember)
+        Try
+            myMethod.Invoke(target, If(myMethod.GetParameters().Length = 0, Nothing, New Object() {target, If(e, EventArgs.Empty)}))
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Sub
+
+    Function Field(ByVal target As Object, ByVal name As String) As Object
+        Return target.GetType().GetField(name, AnyMember).GetValue(target)
+    End Function
+
+    Function Mouse(ByVal x As Integer, ByVal y As Integer) As MouseEventArgs
+        Return New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
+    End Function
+
+    Function Key(ByVal k As Keys) As KeyEventArgs
+        Return New KeyEventArgs(k)
+    End Function
+
+    ''' <summary>The open form of this type, or Nothing.</summary>
+    Function Open(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
+    End Function
+
+    ''' <summary>
+    ''' A script for a menu that mainmenu_Load brings up: the licence dialog is answered and the
+    ''' script goes on once the menu has faded in.
+    ''' </summary>
+    Function MenuScript(ByVal menu As mainmenu) As Script
+        Return New Script().Wait(Function() Open(Of splash1b)() IsNot Nothing).Act(Sub() Open(Of splash1b)().cmdRefgister.PerformClick()) _
+            .Wait(Function() menu.Visible AndAlso Open(Of splash1b)() Is Nothing)
+    End Function
+
+    ''' <summary>Runs the script while the form is shown as a modal dialog.</summary>
+    Sub Run(ByVal myForm As Form, ByVal myScript As Script)
+        myScript.Start()
+        myForm.ShowDialog()
+        myScript.Check()
+    End Sub
+End Module
+
+''' <summary>
+''' Steps that run one after another, each from its own timer: a step that opens a modal window
+''' leaves the following steps running inside it. A failing step, or a script still running after a
+''' minute, closes every open window and is rethrown by Check.
+''' </summary>
+Class Script
+    Private ReadOnly mySteps As New List(Of Object)
+    Private myFailure As Exception
+    Private ReadOnly myWatchdog As New Timer With {.Interval = 60000}
+    Private myDone As Boolean
+    Private myStep As Integer
+
+    Function Wait(ByVal condition As Func(Of Boolean)) As Script
+        mySteps.Add(condition)
+        Return Me
+    End Function
+
+    Function Act(ByVal action As Action) As Script
+        mySteps.Add(action)
+        Return Me
+    End Function
+
+    Sub Start()
+        AddHandler myWatchdog.Tick, Sub() Fail(New TimeoutException("script step " & myStep & " did not finish; open: " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.Name & "/" & f.Visible & "/" & f.Opacity))))
+        myWatchdog.Start()
+        StartStep(0)
+    End Sub
+
+    Private Sub StartStep(ByVal k As Integer)
+        If k >= mySteps.Count Then
+            myDone = True
+            Exit Sub
+        End If
+        myStep = k
+        Dim t As New Timer With {.Interval = 30}
+        AddHandler t.Tick, Sub()
+                               Try
+                                   If TypeOf mySteps(k) Is Action Then
+                                       t.Stop()
+                                       StartStep(k + 1)
+                                       CType(mySteps(k), Action)()
+                                   ElseIf CType(mySteps(k), Func(Of Boolean))() Then
+                                       t.Stop()
+                                       StartStep(k + 1)
+                                   End If
+                               Catch ex As Exception
+                                   t.Stop()
+                                   Fail(ex)
+                               End Try
+                           End Sub
+        t.Start()
+    End Sub
+
+    Private Sub Fail(ByVal ex As Exception)
+        myWatchdog.Stop()
+        If myFailure Is Nothing Then myFailure = ex
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
+            f.Close()
+        Next
+    End Sub
+
+    Sub Check()
+        myWatchdog.Stop()
+        If myFailure IsNot Nothing Then Throw New Exception("script failed: " & myFailure.Message, myFailure)
+        If Not myDone Then Throw New Exception("the window closed before the script ended")
+    End Sub
+End Class
