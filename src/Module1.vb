@@ -811,6 +811,124 @@ Module Module1
     End Function
 
     ''' <summary>
+    ''' The chosen region's countries, from Module2's list for returnCountryNum(region), each once
+    ''' in random order.
+    ''' </summary>
+    Public Function makeTurns(ByVal region As String) As Integer()
+        Dim myLists()() As Integer = {flagUSA, flagCanada, flagCAmerica, flagSAmerica, flagAfrica, flagEurope, flagEurasia, flagOceania, flagGlobe}
+        Dim myTurns() As Integer = CType(myLists(returnCountryNum(region)).Clone(), Integer())
+        Randomize()
+        For i As Integer = myTurns.Length - 1 To 1 Step -1
+            Dim j As Integer = CInt(Int(Rnd() * (i + 1)))
+            Dim tmp As Integer = myTurns(i)
+            myTurns(i) = myTurns(j)
+            myTurns(j) = tmp
+        Next
+        Return myTurns
+    End Function
+
+    ''' <summary>
+    ''' Shows a country's flag in the picture box, as large as fits, in its flagRatio (height:width).
+    ''' </summary>
+    Public Sub drawGameFlag(ByVal myBox As PictureBox, ByVal countryNum As Integer)
+        Dim myRatioString() As String = Split(myCountries(countryNum).flagRatio, ":")
+        Dim myRatio As Double = CDbl(myRatioString(0)) / CDbl(myRatioString(1))
+        Dim mywidth As Integer = myBox.Width
+        Dim myheight As Integer = CInt(myBox.Width * myRatio)
+        If myheight > myBox.Height Then
+            myheight = myBox.Height
+            mywidth = CInt(myBox.Height / myRatio)
+        End If
+        Dim myImage As New Bitmap(myBox.Width, myBox.Height)
+        Dim myFlag As Bitmap = My.Resources.ResourceManager.GetObject(prepFlagName(myCountries(countryNum).name))
+        If Not IsNothing(myFlag) Then
+            Using g As Graphics = Graphics.FromImage(myImage)
+                g.DrawImage(myFlag, New Rectangle((myBox.Width - mywidth) \ 2, (myBox.Height - myheight) \ 2, mywidth, myheight))
+            End Using
+        End If
+        myBox.Image = myImage
+    End Sub
+
+    ''' <summary>
+    ''' The cipher of the score files, keyed as HighscoreShow and editHS key it.
+    ''' </summary>
+    Private Function scoreCipher() As Security.Cryptography.RijndaelManaged
+        Dim myPassword As String = Dec("2E1.478.457.42B.4FC.457.4E6.4F1.35A.457.512.457.4E6.3BD.483.4BA")
+        Dim myHash() As Byte = New Security.Cryptography.SHA512Managed().ComputeHash(myPassword.Select(Function(c) CByte(Asc(c))).ToArray())
+        Dim myCipher As New Security.Cryptography.RijndaelManaged
+        myCipher.Key = myHash.Take(32).ToArray()
+        myCipher.IV = myHash.Skip(32).Take(16).ToArray()
+        Return myCipher
+    End Function
+
+    ''' <summary>
+    ''' The nine regions' "name:score" lines, best first, of the current game type's score file,
+    ''' which becomes ScoreFile: gamedata.dat for mouse, gamedata2.dat otherwise.
+    ''' </summary>
+    Private Function readScoreTable() As List(Of String)()
+        ScoreFile = myStorageArea & If(myGame = "mouse", "\gamedata.dat", "\gamedata2.dat")
+        Dim myTable(8) As List(Of String)
+        For i As Integer = 0 To 8
+            myTable(i) = New List(Of String)
+        Next
+        If Not IO.File.Exists(ScoreFile) Then Return myTable
+        Dim myRegion As Integer = -1
+        Using myReader As New IO.StreamReader(New Security.Cryptography.CryptoStream(IO.File.OpenRead(ScoreFile), scoreCipher().CreateDecryptor(), Security.Cryptography.CryptoStreamMode.Read))
+            Do While Not myReader.EndOfStream
+                Dim myLine As String = myReader.ReadLine()
+                If myLine.StartsWith("*") Then
+                    myRegion = returnCountryNum(myLine.Substring(1))
+                ElseIf myLine <> "" And myRegion <> -1 Then
+                    myTable(myRegion).Add(myLine)
+                End If
+            Loop
+        End Using
+        Return myTable
+    End Function
+
+    ''' <summary>
+    ''' True when the score would be among the ten best of RegionChosen for the current game type.
+    ''' </summary>
+    Public Function isHighScore(ByVal score As Integer) As Boolean
+        Dim myScores As List(Of String) = readScoreTable()(returnCountryNum(RegionChosen))
+        Return myScores.Count < MAXHIGHSCORES OrElse score > CInt(Split(myScores(myScores.Count - 1), ":")(1))
+    End Function
+
+    ''' <summary>
+    ''' Saves a score under the player's name for RegionChosen in the current game type's file, which
+    ''' keeps the ten best of each region, best first, under "*" and the region's name.
+    ''' </summary>
+    Public Sub saveHighScore(ByVal playerName As String, ByVal score As Integer)
+        Dim myTable() As List(Of String) = readScoreTable()
+        Dim myRegion As Integer = returnCountryNum(RegionChosen)
+        myTable(myRegion).Add(playerName & ":" & score)
+        myTable(myRegion) = myTable(myRegion).OrderByDescending(Function(l) CInt(Split(l, ":")(1))).Take(MAXHIGHSCORES).ToList()
+        Using myWriter As New IO.StreamWriter(New Security.Cryptography.CryptoStream(IO.File.Create(ScoreFile), scoreCipher().CreateEncryptor(), Security.Cryptography.CryptoStreamMode.Write))
+            For i As Integer = 0 To 8
+                myWriter.WriteLine("*" & returnCountryName(i))
+                For Each myLine As String In myTable(i)
+                    myWriter.WriteLine(myLine)
+                Next
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Fades out the loading window that mainmenu showed and drops it; a game window calls this when
+    ''' it first activates.
+    ''' </summary>
+    Public Sub dropForm10()
+        If Not IsNothing(myform10) Then
+            For y As Double = 1.0# To 0 Step -0.1
+                myform10.Opacity = y
+                myform10.Invalidate()
+            Next y
+            myform10.Dispose()
+            myform10 = Nothing
+        End If
+    End Sub
+
+    ''' <summary>
     ''' The strings handed to Dec hide their text from a reader of the source. They stay encoded in
     ''' this build, so Dec hands its argument back unchanged.
     ''' </summary>

@@ -7,13 +7,13 @@ Imports System.Reflection
 Module TestHelp
     Private Const AnyMember As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public
 
-    ''' <summary>Calls a form's event handler with (sender, e).</summary>
-    Sub Raise(ByVal target As Object, ByVal handler As String, Optional ByVal e As EventArgs = Nothing)
+    ''' <summary>Calls a form's event handler with (sender, e); the sender is the form unless given.</summary>
+    Sub Raise(ByVal target As Object, ByVal handler As String, Optional ByVal e As EventArgs = Nothing, Optional ByVal sender As Object = Nothing)
         Dim myMethod As MethodInfo = target.GetType().GetMethod(handler, AnyMember)
         Try
-            myMethod.Invoke(target, If(myMethod.GetParameters().Length = 0, Nothing, New Object() {target, If(e, EventArgs.Empty)}))
+            myMethod.Invoke(target, If(myMethod.GetParameters().Length = 0, Nothing, New Object() {If(sender, target), If(e, EventArgs.Empty)}))
         Catch ex As TargetInvocationException
-            Throw ex.InnerException
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
         End Try
     End Sub
 
