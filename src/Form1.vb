@@ -72,32 +72,13 @@ Public Class Form1
     End Sub
 
     Private Sub Answer_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseUp, PictureBox3.MouseUp, PictureBox4.MouseUp, PictureBox5.MouseUp
-        CorrectFormLeft = Me.Left + CInt(112 * scalingX)
-        CorrectFormTop = Me.Top + CInt(284 * scalingX)
-        If CStr(CType(sender, PictureBox).Tag) = myCountries(myTurns(myTurn)).name Then
-            myScore = myScore + 10
-            Label1.Text = "Score: " & myScore
-            Dim myRight As New correctForm2
-            myRight.Show()
-        Else
-            Dim myWrong As New inCorrectForm
-            myWrong.Show()
-        End If
+        showAnswer(Me, CStr(CType(sender, PictureBox).Tag) = myCountries(myTurns(myTurn)).name)
         myTurn = myTurn + 1
         nextTurn()
     End Sub
 
-    ''' <summary>
-    ''' A score among the region's ten best asks the player's name and is saved; then the game closes.
-    ''' </summary>
     Private Sub endGame()
-        If isHighScore(myScore) Then
-            pMyPresetName = ""
-            didCancel = False
-            Dim myNameForm As New ButtonName
-            myNameForm.ShowDialog()
-            If Not didCancel And pMyPresetName <> "" Then saveHighScore(pMyPresetName, myScore)
-        End If
+        saveGameScore()
         Me.Close()
     End Sub
 

@@ -929,6 +929,36 @@ Module Module1
     End Sub
 
     ''' <summary>
+    ''' Scores a game's answer: a right one adds 10 to myScore and pops up correctForm2, a wrong one
+    ''' inCorrectForm, both placed over the game window.
+    ''' </summary>
+    Public Sub showAnswer(ByVal myGameForm As Form, ByVal right As Boolean)
+        CorrectFormLeft = myGameForm.Left + CInt(112 * scalingX)
+        CorrectFormTop = myGameForm.Top + CInt(284 * scalingX)
+        If right Then
+            myScore = myScore + 10
+            Dim myRight As New correctForm2
+            myRight.Show()
+        Else
+            Dim myWrong As New inCorrectForm
+            myWrong.Show()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' At a game's end, a score among the region's ten best asks the player's name and is saved.
+    ''' </summary>
+    Public Sub saveGameScore()
+        If isHighScore(myScore) Then
+            pMyPresetName = ""
+            didCancel = False
+            Dim myNameForm As New ButtonName
+            myNameForm.ShowDialog()
+            If Not didCancel And pMyPresetName <> "" Then saveHighScore(pMyPresetName, myScore)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' The strings handed to Dec hide their text from a reader of the source. They stay encoded in
     ''' this build, so Dec hands its argument back unchanged.
     ''' </summary>
