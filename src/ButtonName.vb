@@ -32,7 +32,7 @@ Public Class ButtonName
 
         For i As Integer = 0 To TextBox1.Text.Length - 1
             Dim tmpString As String = TextBox1.Text.Substring(i, 1)
-            If charactersAllowed.IndexOf(tmpString) = 0 Then
+            If charactersAllowed.IndexOf(tmpString) = -1 Then
                 originalText = originalText.Replace(tmpString, String.Empty)
                 tmpFound = 1
             End If

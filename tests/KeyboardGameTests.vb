@@ -46,7 +46,7 @@ Public Class KeyboardGameTests
         Next
         myScript.Wait(Function() Open(Of ButtonName)() IsNot Nothing).Act(
             Sub()
-                Open(Of ButtonName)().TextBox1.Text = "Keys"
+                Open(Of ButtonName)().TextBox1.Text = "keys"
                 Open(Of ButtonName)().Button1.PerformClick()
             End Sub) _
             .Wait(Function() Open(Of keyboardForm)() Is Nothing AndAlso menu.Visible) _
@@ -58,9 +58,9 @@ Public Class KeyboardGameTests
         Raise(eraser, "editHS_Load")
         myGame = "keyboard"
         Raise(eraser, "ReadHighScores2")
-        Assert.Equal("Keys:" & score, HighScoreList(1, 0))
+        Assert.Equal("keys:" & score, HighScoreList(1, 0))
         myGame = "mouse"
         Raise(eraser, "ReadHighScores2")
-        Assert.DoesNotContain(HighScoreList.Cast(Of String)(), Function(l) l.StartsWith("Keys"))
+        Assert.DoesNotContain(HighScoreList.Cast(Of String)(), Function(l) l.StartsWith("keys"))
     End Sub
 End Class

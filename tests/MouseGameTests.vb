@@ -41,7 +41,7 @@ Public Class MouseGameTests
         Next
         myScript.Wait(Function() Open(Of ButtonName)() IsNot Nothing).Act(
             Sub()
-                Open(Of ButtonName)().TextBox1.Text = "Tester"
+                Open(Of ButtonName)().TextBox1.Text = "tester"
                 Open(Of ButtonName)().Button1.PerformClick()
             End Sub) _
             .Wait(Function() Open(Of Form1)() Is Nothing AndAlso menu.Visible) _
@@ -54,7 +54,7 @@ Public Class MouseGameTests
         Run(board, New Script().Wait(Function() board.Visible).Act(
             Sub()
                 Raise(board, "Timer1_Tick")
-                Assert.Equal("Tester", CType(Field(board, "nameArray"), String())(0))
+                Assert.Equal("tester", CType(Field(board, "nameArray"), String())(0))
                 Assert.Equal(CStr(score), CType(Field(board, "scoreArray"), String())(0))
                 board.Close()
             End Sub))
