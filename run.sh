@@ -6,7 +6,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 need=""
-for p in mono-devel libmono-system-windows-forms4.0-cil libmono-system-xml-linq4.0-cil libgdiplus xvfb xauth fonts-dejavu-core; do
+for p in mono-devel libmono-system-windows-forms4.0-cil libmono-system-xml-linq4.0-cil libgdiplus xvfb xauth openbox fonts-dejavu-core; do
     dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"
 done
 if [ -n "$need" ]; then
@@ -28,5 +28,6 @@ if [ "${1:-start}" = test ]; then
 elif [ -n "${DISPLAY:-}" ]; then
     mono "$out/FlagScholar.exe"
 else
-    xvfb-run -a -s "-screen 0 1280x1024x24" mono "$out/FlagScholar.exe"
+    # a window manager, so that the forms are activated as on a desktop
+    xvfb-run -a -s "-screen 0 1280x1024x24" sh -c "openbox & mono '$out/FlagScholar.exe'"
 fi

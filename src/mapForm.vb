@@ -154,6 +154,7 @@ Public Class mapForm
                     myform10.Opacity = y
                     myform10.Invalidate()
                 Next y
+                myform10.Dispose()
                 myform10 = Nothing
             End If
 

@@ -56,6 +56,7 @@ Public Class MenuTests
 
     <Fact>
     Public Sub HelpTurnsItsPagesAndCloses()
+        scalingX = 1
         Dim myHelp As New Help
         Run(myHelp, New Script().Wait(Function() myHelp.PictureBox1.Visible).Act(
             Sub()
@@ -71,6 +72,7 @@ Public Class MenuTests
 
     <Fact>
     Public Sub HighScoresShowAFileInTheFormatTheEraserWrites()
+        scalingX = 1
         myStorageArea = IO.Path.Combine(IO.Path.GetTempPath(), "fs-hs-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(myStorageArea)
         Dim eraser As New editHS

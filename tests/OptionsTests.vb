@@ -52,6 +52,7 @@ Public Class OptionsTests
 
     <Fact>
     Public Sub APresetIsSavedUnderANameReadBackAndDeleted()
+        scalingX = 1
         myStorageArea = IO.Path.Combine(IO.Path.GetTempPath(), "fs-preset-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(myStorageArea)
         Dim presets As String = myStorageArea & "/presets.dat"

@@ -54,7 +54,7 @@ End Module
 ''' <summary>
 ''' Steps that run one after another, each from its own timer: a step that opens a modal window
 ''' leaves the following steps running inside it. A failing step, or a script still running after a
-''' minute, closes every open window and is rethrown by Check.
+''' minute, closes every open window, each second until Check rethrows the failure.
 ''' </summary>
 Class Script
     Private ReadOnly mySteps As New List(Of Object)
@@ -105,7 +105,7 @@ Class Script
     End Sub
 
     Private Sub Fail(ByVal ex As Exception)
-        myWatchdog.Stop()
+        myWatchdog.Interval = 1000
         If myFailure Is Nothing Then myFailure = ex
         For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
             f.Close()
