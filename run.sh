@@ -21,9 +21,14 @@ out=$(dirname "$project")/bin/Debug/net48
 gcc -shared -fPIC -o "$out/libwin32stub.so" stubs/win32/win32stub.c
 if [ "${1:-start}" = test ]; then
     runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
-    export HOME=$(mktemp -d)
-    xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" \
-        "$out/FlagScholar.Tests.dll" -noshadow -parallel none ${XUNIT_ARGS:-} | tee "$HOME/xunit.log"
+    # Mono's libgdiplus now and then aborts on a corrupted heap, or hangs in its crash reporter:
+    # a run that ends without the runner's summary is run once more.
+    for try in 1 2; do
+        export HOME=$(mktemp -d)
+        xvfb-run -a -s "-screen 0 1280x1024x24" timeout 900 mono "$runner" \
+            "$out/FlagScholar.Tests.dll" -noshadow -parallel none ${XUNIT_ARGS:-} | tee "$HOME/xunit.log" || true
+        grep -q "TEST EXECUTION SUMMARY" "$HOME/xunit.log" && break
+    done
     awk '/^=== TEST EXECUTION SUMMARY ===/{s=1} s && /Total:/{gsub(",","");for(i=1;i<=NF;i++){if($i=="Failed:")f+=$(i+1);if($i=="Errors:")f+=$(i+1);if($i=="Total:")t+=$(i+1);if($i=="Skipped:")k+=$(i+1)}} END{printf "%d passed, %d failed\n", t-f-k, f; exit (f>0||t==0)}' "$HOME/xunit.log"
 elif [ -n "${DISPLAY:-}" ]; then
     mono "$out/FlagScholar.exe"

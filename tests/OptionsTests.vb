@@ -104,12 +104,12 @@ Public Class OptionsTests
 
         Dim eraser As New editHS
         Run(eraser, New Script().Wait(Function() eraser.Visible).Act(Sub() eraser.Button4.PerformClick()) _
-            .Wait(Function() Answer("Yes")).Act(Sub() eraser.Button2.PerformClick()))
+            .Wait(Function() Answer("Yes")).Wait(Function() HighScoreList(1, 0) = "").Act(Sub() eraser.Button2.PerformClick()))
         Assert.Equal(mouseFile, IO.File.ReadAllBytes(myStorageArea & "/gamedata.dat"))
 
         eraser = New editHS
         Run(eraser, New Script().Wait(Function() eraser.Visible).Act(Sub() eraser.Button3.PerformClick()) _
-            .Wait(Function() Answer("Yes")).Act(Sub() eraser.Button1.PerformClick()))
+            .Wait(Function() Answer("Yes")).Wait(Function() HighScoreList(0, 0) = "").Act(Sub() eraser.Button1.PerformClick()))
         Assert.Equal("mouse", myGame)
         RegionChosen = "USA"
         Assert.True(isHighScore(0))
