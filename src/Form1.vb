@@ -62,12 +62,9 @@ Public Class Form1
         Next
         myNames = myNames.OrderBy(Function(n) Rnd()).ToList()
         For i As Integer = 0 To myButtons.GetUpperBound(0)
-            myButtons(i).Visible = i < myNames.Count
-            If i < myNames.Count Then
-                myButtons(i).Image = DrawButton(myNames(i), False)
-                myButtons(i).Tag = myNames(i)
-                makeRgn(myButtons(i), myShapeType)
-            End If
+            myButtons(i).Image = DrawButton(myNames(i), False)
+            myButtons(i).Tag = myNames(i)
+            makeRgn(myButtons(i), myShapeType)
         Next
     End Sub
 

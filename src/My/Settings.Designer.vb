@@ -150,7 +150,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("True")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")> _
         Public Property myFontOtl() As Boolean
             Get
                 Return CType(Me("myFontOtl"), Boolean)
