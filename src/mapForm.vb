@@ -148,15 +148,7 @@ Public Class mapForm
             Next i
 
             'Close form 10
-            If Not IsNothing(myform10) Then
-                Dim y As Double
-                For y = 1.0# To 0 Step -0.1
-                    myform10.Opacity = y
-                    myform10.Invalidate()
-                Next y
-                myform10.Dispose()
-                myform10 = Nothing
-            End If
+            dropForm10()
 
             ' Order matters here. Centre on the selection, draw the map, snapshot it into
             ' mydestbmp, and only then start Timer2, which paints over that snapshot.
