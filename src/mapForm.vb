@@ -1063,6 +1063,7 @@ Public Class mapForm
                 Application.DoEvents()
             Next
             tmpg.Dispose()
+            myPicBox.Image = newBmp.Clone
         End Using
     End Sub
     Private Sub fadeMapIn(myPicBox As PictureBox, nRed As Integer, nGreen As Integer, nBlue As Integer)
@@ -1088,6 +1089,7 @@ Public Class mapForm
                 Application.DoEvents()
             Next
             tmpg.Dispose()
+            myPicBox.Image = NewBmp.Clone
         End Using
     End Sub
 

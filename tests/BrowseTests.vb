@@ -24,7 +24,7 @@ Public Class BrowseTests
         Dim map As mapForm = Nothing
         mpIndexSelected = Country("France")
         statesProvincesOn = True
-        Run(menu, MenuScript(menu).Act(
+        Dim myScript As Script = MenuScript(menu).Act(
             Sub()
                 Raise(menu, "PictureBox5_MouseUp", Mouse(1, 1))
                 Raise(menu, "mainmenu_MouseMove", Mouse(470, 170))
@@ -42,12 +42,24 @@ Public Class BrowseTests
                 Raise(map, "PictureBox1_MouseUp", Mouse(1, 1))
                 Assert.Equal("Germany", map.Label1.Text)
                 Assert.Equal(myCountries(germany).Capital, map.Label2.Text)
-                Raise(map, "PictureBox4_Click")
-                Assert.True(map.FlowLayoutPanel1.Visible)
-                Raise(map, "PictureBox5_Click")
-                Assert.False(map.FlowLayoutPanel1.Visible)
-                Raise(map, "Form1_KeyDown", Key(Keys.Escape))
-            End Sub) _
+            End Sub)
+        ' info, map, info, map: each click returns, then the form paints
+        Dim myClicks As Integer
+        For i As Integer = 1 To 4
+            Dim myClick As Integer = i
+            myScript.Act(Sub()
+                             Raise(map, If(myClick Mod 2 = 1, "PictureBox4_Click", "PictureBox5_Click"))
+                             myClicks = myClick
+                         End Sub) _
+                .Wait(Function() myClicks = myClick).Act(
+                Sub()
+                    map.Refresh()
+                    Assert.Same(map, Open(Of mapForm)())
+                    Assert.Equal(myClick Mod 2 = 1, map.FlowLayoutPanel1.Visible)
+                    Assert.True(map.PictureBox1.Visible)
+                End Sub)
+        Next
+        Run(menu, myScript.Act(Sub() Raise(map, "Form1_KeyDown", Key(Keys.Escape))) _
             .Wait(Function() Open(Of mapForm)() Is Nothing AndAlso menu.Visible).Act(Sub() menu.Close()))
     End Sub
 

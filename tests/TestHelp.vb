@@ -36,11 +36,12 @@ Module TestHelp
 
     ''' <summary>
     ''' A script for a menu that mainmenu_Load brings up: the licence dialog is answered and the
-    ''' script goes on once the menu has faded in.
+    ''' script goes on once Load has gone on past it to the colour map (the dialog's modal loop can
+    ''' run timers for a while after the dialog is gone).
     ''' </summary>
     Function MenuScript(ByVal menu As mainmenu) As Script
         Return New Script().Wait(Function() Open(Of splash1b)() IsNot Nothing).Act(Sub() Open(Of splash1b)().cmdRefgister.PerformClick()) _
-            .Wait(Function() menu.Visible AndAlso Open(Of splash1b)() Is Nothing)
+            .Wait(Function() menu.Visible AndAlso Open(Of splash1b)() Is Nothing AndAlso Field(menu, "myColRef") IsNot Nothing)
     End Function
 
     ''' <summary>Runs the script while the form is shown as a modal dialog.</summary>
@@ -53,8 +54,9 @@ End Module
 
 ''' <summary>
 ''' Steps that run one after another, each from its own timer: a step that opens a modal window
-''' leaves the following steps running inside it. A failing step, or a script still running after a
-''' minute, closes every open window, each second until Check rethrows the failure.
+''' leaves the following steps running inside it. A failing step, an exception in the message loop,
+''' or a script still running after a minute, closes every open window, each second until Check
+''' rethrows the failure.
 ''' </summary>
 Class Script
     Private ReadOnly mySteps As New List(Of Object)
@@ -62,6 +64,8 @@ Class Script
     Private ReadOnly myWatchdog As New Timer With {.Interval = 60000}
     Private myDone As Boolean
     Private myStep As Integer
+    ' a fault in painting or another message reaches the script instead of ending the program
+    Private ReadOnly myThreadException As Threading.ThreadExceptionEventHandler = Sub(s, e) Fail(e.Exception)
 
     Function Wait(ByVal condition As Func(Of Boolean)) As Script
         mySteps.Add(condition)
@@ -76,6 +80,7 @@ Class Script
     Sub Start()
         AddHandler myWatchdog.Tick, Sub() Fail(New TimeoutException("script step " & myStep & " did not finish; open: " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.Name & "/" & f.Visible & "/" & f.Opacity))))
         myWatchdog.Start()
+        AddHandler Application.ThreadException, myThreadException
         StartStep(0)
     End Sub
 
@@ -114,6 +119,7 @@ Class Script
 
     Sub Check()
         myWatchdog.Stop()
+        RemoveHandler Application.ThreadException, myThreadException
         If myFailure IsNot Nothing Then Throw New Exception("script failed: " & myFailure.Message, myFailure)
         If Not myDone Then Throw New Exception("the window closed before the script ended")
     End Sub
