@@ -939,9 +939,11 @@ Module Module1
             myScore = myScore + 10
             Dim myRight As New correctForm2
             myRight.Show()
+            myRight.Dispose()
         Else
             Dim myWrong As New inCorrectForm
             myWrong.Show()
+            myWrong.Dispose()
         End If
     End Sub
 

@@ -565,6 +565,7 @@ MyError:
                                 myform1 = New Form1
                                 myform1.ShowDialog()
                             Else
+                                dropForm10()
                                 Dim myform9a As New splash1b
                                 ' myRuns is 4 when this branch runs, so the number shown here is
                                 ' always 3.
@@ -600,6 +601,7 @@ MyError:
                                 Dim myform1 As New keyboardForm
                                 myform1.ShowDialog()
                             Else
+                                dropForm10()
                                 Dim myform9a As New splash1b
                                 myform9a.lblInfo.Text = Dec("3D3.4C5.507.160.478.42B.512.457.160.507.4F1.457.44C.160") + CStr(myRuns - 1) + Dec("160.4C5.507.4FC.160.4C5.462.160.231.160.4FC.4E6.483.42B.4A4.160.4E6.507.4BA.4F1.160.462.4C5.4E6.160.4FC.478.483.4F1.160.386.457.46D.483.4C5.4BA.1FA") + vbLf + Dec("370.4A4.457.42B.4F1.457.160.4D0.507.4E6.441.478.42B.4F1.457.160.302.4A4.42B.46D.391.441.478.4C5.4A4.42B.4E6.160.462.4C5.4E6.160.4FC.478.457.160.4A4.4C5.51D.160.4D0.4E6.483.441.457.160.4C5.462.160.18C.23C.1FA.273.273.1FA.160.3D3.4C5.507.160.51D.483.4A4.4A4.160.436.457.160.42B.436.4A4.457.160.4FC.4C5.160.4D0.4A4.42B.533.160.457.42B.441.478.160.4E6.457.46D.483.4C5.4BA.160.42B.4F1.160.4AF.42B.4BA.533.160.4FC.483.4AF.457.4F1.160.42B.4F1.160.533.4C5.507.160.51D.483.4F1.478.160.42B.4BA.44C.160.4FC.478.457.160.4D0.4E6.4C5.46D.4E6.42B.4AF.160.51D.483.4A4.4A4.160.4BA.457.512.457.4E6.160.457.528.4D0.483.4E6.457.16B")
                                 myform9a.cmdTry.Text = Dec("34F.42B.483.4BA.160.34F.457.4BA.507")

@@ -23,16 +23,19 @@ Public Class KeyboardGameTests
             .Wait(Function() Open(Of keyboardForm)() IsNot Nothing AndAlso Open(Of keyboardForm)().Visible) _
             .Act(Sub()
                      game = Open(Of keyboardForm)()
+                     Raise(game, "keyboardForm_Activated")
                      Type(game, UCase(Answer(game)))
                  End Sub) _
             .Wait(Function() CInt(Field(game, "myTurn")) = 1) _
             .Act(Sub()
                      Assert.Equal(10, myScore)
+                     Assert.Null(Open(Of correctForm2)())
                      Type(game, "Atlantis")
                  End Sub) _
             .Wait(Function() CInt(Field(game, "myTurn")) = 2) _
             .Act(Sub()
                      Assert.Equal(10, myScore)
+                     Assert.Null(Open(Of inCorrectForm)())
                      Type(game, "")
                      Assert.Equal(2, Field(game, "myTurn"))
                      Raise(game, "keyboardForm_KeyDown", Key(Keys.F1))

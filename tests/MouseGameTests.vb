@@ -31,10 +31,14 @@ Public Class MouseGameTests
             .Wait(Function() CInt(Field(game, "myTurn")) = 1) _
             .Act(Sub()
                      Assert.Equal(10, myScore)
+                     Assert.Null(Open(Of correctForm2)())
                      ClickAnswer(game, False)
                  End Sub) _
             .Wait(Function() CInt(Field(game, "myTurn")) = 2) _
-            .Act(Sub() Assert.Equal(10, myScore))
+            .Act(Sub()
+                     Assert.Equal(10, myScore)
+                     Assert.Null(Open(Of inCorrectForm)())
+                 End Sub)
         For k As Integer = 2 To flagCanada.Length - 1
             Dim myTurn As Integer = k
             myScript.Act(Sub() ClickAnswer(game, True)).Wait(Function() CInt(Field(game, "myTurn")) = myTurn + 1 OrElse Open(Of ButtonName)() IsNot Nothing)
@@ -112,12 +116,12 @@ Public Class MouseGameTests
             .Wait(Function() menu.Visible AndAlso Open(Of splash1b)() Is Nothing).Act(
             Sub()
                 Assert.Null(Open(Of Form1)())
+                Assert.Null(Open(Of Form10)())
                 Raise(menu, "mainmenu_MouseMove", Mouse(470, 170))
                 Assert.Equal("Europe", Field(menu, "myRegionSelection"))
                 Assert.True(menu.RunsGoodHiddenFolder())
                 menu.Close()
             End Sub))
-        If myform10 IsNot Nothing Then myform10.Dispose()
         Assert.NotEqual("", refused)
     End Sub
 End Class
