@@ -20,5 +20,8 @@ Public Class PerPixelAlphaForm
         Me.BackgroundImage = bitmap
         Me.BackgroundImageLayout = ImageLayout.Stretch
         Me.Opacity = opacity / 255
+        ' Under Mono the window is already Visible while its Load runs, so the Show that follows
+        ' would not map it until Load returns: hidden here, that Show puts it on screen at once.
+        If Me.Visible Then Me.Visible = False
     End Sub
 End Class

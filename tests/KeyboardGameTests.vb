@@ -32,6 +32,7 @@ Public Class KeyboardGameTests
                      Assert.Null(Open(Of correctForm2)())
                      Type(game, "Atlantis")
                  End Sub) _
+            .SeesPopup(Of inCorrectForm)() _
             .Wait(Function() CInt(Field(game, "myTurn")) = 2) _
             .Act(Sub()
                      Assert.Equal(10, myScore)

@@ -28,6 +28,7 @@ Public Class MouseGameTests
                      Assert.Equal(flagCanada.OrderBy(Function(c) c), CType(Field(game, "myTurns"), Integer()).OrderBy(Function(c) c))
                      ClickAnswer(game, True)
                  End Sub) _
+            .SeesPopup(Of correctForm2)() _
             .Wait(Function() CInt(Field(game, "myTurn")) = 1) _
             .Act(Sub()
                      Assert.Equal(10, myScore)

@@ -77,6 +77,29 @@ Class Script
         Return Me
     End Function
 
+    ''' <summary>
+    ''' A step that runs while a pop-up of this type waits out its time: it reads the screen at the
+    ''' pop-up's centre until that shows the pop-up's (solid) bitmap or the pop-up has gone, and fails
+    ''' unless it showed it.
+    ''' </summary>
+    Function SeesPopup(Of T As PerPixelAlphaForm)() As Script
+        Dim myOpened, mySeen As Boolean
+        Wait(Function()
+                 Dim myPopup As T = Open(Of T)()
+                 If myPopup Is Nothing Then Return myOpened
+                 myOpened = True
+                 Dim myBitmap As Bitmap = CType(myPopup.BackgroundImage, Bitmap)
+                 Using myScreen As New Bitmap(1, 1)
+                     Using g As Graphics = Graphics.FromImage(myScreen)
+                         g.CopyFromScreen(myPopup.Left + myPopup.Width \ 2, myPopup.Top + myPopup.Height \ 2, 0, 0, New Size(1, 1))
+                     End Using
+                     mySeen = myScreen.GetPixel(0, 0).ToArgb() = myBitmap.GetPixel(myBitmap.Width \ 2, myBitmap.Height \ 2).ToArgb()
+                 End Using
+                 Return mySeen
+             End Function)
+        Return Act(Sub() Assert.True(mySeen, GetType(T).Name & " was not seen on screen"))
+    End Function
+
     Sub Start()
         AddHandler myWatchdog.Tick, Sub() Fail(New TimeoutException("script step " & myStep & " did not finish; open: " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.Name & "/" & f.Visible & "/" & f.Opacity))))
         myWatchdog.Start()
