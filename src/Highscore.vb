@@ -20,7 +20,7 @@ Public Class Highscore
     Public Overrides Function ToString() As String
         ' Pads to a fixed width, so for names of up to 20 characters the score starts at the same
         ' column. For example, "Ann" gets 17 spaces after "Ann:".
-        Return PlayerName & ":" & Space(20 - Len(PlayerName)) & PlayerScore.ToString
+        Return PlayerName & ":" & Space(Math.Max(0, 20 - Len(PlayerName))) & PlayerScore.ToString
     End Function
 
     Public Function toMyNameArray() As String
