@@ -36,6 +36,7 @@ Public Class HighscoreShow
     Dim fsOutput As System.IO.FileStream
     Dim bytKey() As Byte
     Dim bytIV() As Byte
+    Dim myLastFrame As Image
 
     Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         isStart = True
@@ -184,10 +185,14 @@ Public Class HighscoreShow
             Catch ex As Exception
                 Throw
             Finally
-                objReader.Close()
-                objReader.Dispose()
+                If objReader IsNot Nothing Then
+                    objReader.Close()
+                    objReader.Dispose()
+                End If
                 ' The plain-text temp file is deleted on every exit path, including errors.
-                Kill(myTempFile)
+                If System.IO.File.Exists(myTempFile) Then
+                    Kill(myTempFile)
+                End If
 
             End Try
         End If
@@ -306,17 +311,22 @@ Public Class HighscoreShow
         myStringFormat3.LineAlignment = StringAlignment.Center
 
         Dim myPath As GraphicsPath = New GraphicsPath
+        Dim myFamily As FontFamily = New FontFamily("Arial")
         Dim myText As String
 
         g.TextRenderingHint = TextRenderingHint.AntiAlias
         g.SmoothingMode = SmoothingMode.HighQuality
         myText = "Game Type: " & StrConv(myGame, vbProperCase)
-        myPath.AddString(myText, New FontFamily("Arial"), CInt(FontStyle.Bold), 20, myRect, myStringFormat)
+        myPath.AddString(myText, myFamily, CInt(FontStyle.Bold), 20, myRect, myStringFormat)
         ' The dark translucent fill goes first. The path is then drawn 4 scaled pixels up-left in
         ' lighter grey, which gives a drop shadow.
-        g.FillPath(New SolidBrush(Color.FromArgb(100, 0, 0, 0)), myPath)
+        Using myBrush As New SolidBrush(Color.FromArgb(100, 0, 0, 0))
+            g.FillPath(myBrush, myPath)
+        End Using
         g.TranslateTransform(-4 * scalingX, -4 * scalingX)
-        g.FillPath(New SolidBrush(Color.FromArgb(255, 155, 155, 155)), myPath)
+        Using myBrush As New SolidBrush(Color.FromArgb(255, 155, 155, 155))
+            g.FillPath(myBrush, myPath)
+        End Using
 
         'new path
         g1.TextRenderingHint = TextRenderingHint.AntiAlias
@@ -325,14 +335,19 @@ Public Class HighscoreShow
         myPath.Reset()
 
         myText = StrConv(myRegions(myRegionIndex), vbProperCase)
-        myPath.AddString(myText, New FontFamily("Arial"), CInt(FontStyle.Bold), 17, myRect2, myStringFormat)
-        g1.FillPath(New SolidBrush(Color.FromArgb(100, 0, 0, 0)), myPath)
+        myPath.AddString(myText, myFamily, CInt(FontStyle.Bold), 17, myRect2, myStringFormat)
+        Using myBrush As New SolidBrush(Color.FromArgb(100, 0, 0, 0))
+            g1.FillPath(myBrush, myPath)
+        End Using
         g1.TranslateTransform(-4 * scalingX, -4 * scalingX)
-        g1.FillPath(New SolidBrush(Color.FromArgb(255, 100, 100, 100)), myPath)
+        Using myBrush As New SolidBrush(Color.FromArgb(255, 100, 100, 100))
+            g1.FillPath(myBrush, myPath)
+        End Using
 
         'loop through first and copy names from array into textboxes
         Dim i As Integer
         Dim myRecf As Rectangle
+        Dim myFont As Font = New Font("Tahoma", 10)
         For i = 0 To UBound(nameArray) - 1
             myRecf.X = 40 * scalingX
             ' Rows are 20 apart starting at 75, so row 9 sits at 255 before scaling.
@@ -340,12 +355,16 @@ Public Class HighscoreShow
             myRecf.Width = 265 * scalingX
             myRecf.Height = 20 * scalingX
 
-            g1.DrawString(nameArray(i), New Font("Tahoma", 10), Brushes.Gray, myRecf, myStringFormat2)
-            g1.DrawString(scoreArray(i), New Font("Tahoma", 10), Brushes.Gray, myRecf, myStringFormat3)
+            g1.DrawString(nameArray(i), myFont, Brushes.Gray, myRecf, myStringFormat2)
+            g1.DrawString(scoreArray(i), myFont, Brushes.Gray, myRecf, myStringFormat3)
 
         Next
         ' A clone is needed because myBackBitmap is disposed at the end of this method.
+        Dim oldImage As Image = PictureBox1.Image
         PictureBox1.Image = myBackBitmap.Clone
+        If oldImage IsNot Nothing Then
+            oldImage.Dispose()
+        End If
         PictureBox1.Invalidate()
         ' second graphic
         Dim myRect3 As Rectangle = New Rectangle(0, 0, 345 * scalingX, 413 * scalingX)
@@ -365,7 +384,9 @@ Public Class HighscoreShow
 
         For j = totalAlpha To start Step maxAlpha
             g2.DrawImage(srcBitmap, myRect3)
-            g2.FillRectangle(New SolidBrush(Color.FromArgb(j, 32, 32, 32)), myRect3)
+            Using myBrush As New SolidBrush(Color.FromArgb(j, 32, 32, 32))
+                g2.FillRectangle(myBrush, myRect3)
+            End Using
             PictureBox2.Image = myBitmap
             PictureBox2.Invalidate()
             ' The sleep plus message pumping lets each fade step paint on the UI thread.
@@ -375,6 +396,12 @@ Public Class HighscoreShow
 
         ' The final frame is a clone because myBitmap is disposed below.
         PictureBox2.Image = myBitmap.Clone
+        ' The last final frame is kept here, not read back from PictureBox2, because a tick run by
+        ' DoEvents in the loop above leaves PictureBox2 holding its own frame while it draws.
+        If myLastFrame IsNot Nothing Then
+            myLastFrame.Dispose()
+        End If
+        myLastFrame = PictureBox2.Image
         PictureBox2.Invalidate()
 
         g1.Dispose()
@@ -383,6 +410,9 @@ Public Class HighscoreShow
         srcBitmap.Dispose()
         myBitmap.Dispose()
         myBackBitmap.Dispose()
+        myFont.Dispose()
+        myFamily.Dispose()
+        myPath.Dispose()
 
     End Sub
 
@@ -515,8 +545,12 @@ Public Class HighscoreShow
 
         Catch ex As Exception
 
-            fsInput.Close()
-            fsOutput.Close()
+            If fsInput IsNot Nothing Then
+                fsInput.Close()
+            End If
+            If fsOutput IsNot Nothing Then
+                fsOutput.Close()
+            End If
 
         End Try
 
