@@ -28,6 +28,7 @@ Module Module1
     Public myStorageArea As String
 
     Private Declare Auto Function AddFontMemResourceEx Lib "Gdi32.dll" (ByVal pbFont As IntPtr, ByVal cbFont As Int32, ByVal pdv As Integer, ByRef pcFonts As Integer) As IntPtr
+    Private embeddedFonts As System.Drawing.Text.PrivateFontCollection 'Loaded once and shared by every call to GetFont.
 
     'Variables for the "Accent" color setup for the big button
     Public myHue1 As Long
@@ -191,6 +192,7 @@ Module Module1
     ''' be embedded under exactly that name, or the stream is Nothing and the reads below fail.
     ''' </summary>
     Public Function GetFont() As System.Drawing.Text.PrivateFontCollection
+        If embeddedFonts IsNot Nothing Then Return embeddedFonts
         Dim myAssembly As String = Reflection.Assembly.GetExecutingAssembly().GetName().Name.ToString
 
         Dim NoOfCopies As Integer ' No of embedded font
@@ -208,6 +210,7 @@ Module Module1
         Dim fontdata As Byte() = New Byte(Instream.Length) {}
 
         Instream.Read(fontdata, 0, Int(CInt(Instream.Length)))
+        Instream.Dispose()
 
         Dim fnt As IntPtr = System.Runtime.InteropServices.Marshal.AllocHGlobal(System.Runtime.InteropServices.Marshal.SizeOf(GetType(Byte)) * fontdata.Length)
 
@@ -221,8 +224,11 @@ Module Module1
         ' reference and receives the number of fonts installed.
         AddFontMemResourceEx(fnt, fontdata.Length, 0, NoOfCopies)
 
-        System.Runtime.InteropServices.Marshal.FreeHGlobal(fnt)
+        ' The collection reads the font from this block for as long as it is used, so the block
+        ' is released when the process exits.
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub(sender As Object, e As EventArgs) System.Runtime.InteropServices.Marshal.FreeHGlobal(fnt)
 
+        embeddedFonts = pfc
         GetFont = pfc
 
     End Function
@@ -361,6 +367,7 @@ Module Module1
 
         Dim AccentColorRGB As Long
         AccentColorRGB = mycoltool.HSBToRGB(accentColor)
+        btnbackground1.Dispose()
         ' myOpa becomes the alpha of the background fill, so it must stay within 0 to 255 or
         ' Color.FromArgb throws.
         btnbackground1 = New SolidBrush(Color.FromArgb(myOpa, mycoltool.red(AccentColorRGB), mycoltool.green(AccentColorRGB), mycoltool.blue(AccentColorRGB)))
@@ -435,6 +442,14 @@ Module Module1
         End If
         mainGraphic.FillPath(myFtFll, myPG1)
 
+        If highlight = True Then
+
+            Using m As New SolidBrush(Color.FromArgb(100, 0, 255, 0))
+                mainGraphic.FillRectangle(m, drawrct)
+            End Using
+
+        End If
+
 
         fnt.Dispose()
         myShdwPn.Dispose()
@@ -442,6 +457,16 @@ Module Module1
         myFtFll.Dispose()
 
         'Set'm free.
+
+        tImg.Dispose()
+        BevelImage.Dispose()
+        btnbackground1.Dispose()
+        GrayBrush.Dispose()
+        blackpen.Dispose()
+        myPG1.Dispose()
+        myPG2.Dispose()
+        sF.Dispose()
+        myFmt.Dispose()
 
         mainGraphic.Dispose()
         ' The bitmap is returned undisposed, so the caller owns it.
@@ -573,6 +598,7 @@ Module Module1
 
         Dim AccentColorRGB As Long
         AccentColorRGB = mycoltool.HSBToRGB(accentColor)
+        btnbackground1.Dispose()
         ' PmyOpa must stay within 0 to 255 or Color.FromArgb throws.
         btnbackground1 = New SolidBrush(Color.FromArgb(PmyOpa, mycoltool.red(AccentColorRGB), mycoltool.green(AccentColorRGB), mycoltool.blue(AccentColorRGB)))
 
@@ -649,6 +675,16 @@ Module Module1
 
         'Set'm free.
 
+        tImg.Dispose()
+        BevelImage.Dispose()
+        btnbackground1.Dispose()
+        GrayBrush.Dispose()
+        blackpen.Dispose()
+        myPG1.Dispose()
+        myPG2.Dispose()
+        sF.Dispose()
+        myFmt.Dispose()
+
         mainGraphic.Dispose()
         ' The caller owns and must dispose the returned bitmap.
         DrawPresetButton = cfBitmap
@@ -671,9 +707,9 @@ Module Module1
             ' Corners are rounded with a staircase of one pixel steps that spans 10 units on each
             ' side.
             Case 1
-                myGP.AddLine(0, 10 * scalingX, 1 * scalingX, 10 * scalingX * scalingX)
-                myGP.AddLine(1 * scalingX, 10 * scalingX, 1 * scalingX, 6 * scalingX * scalingX)
-                myGP.AddLine(1 * scalingX, 6 * scalingX, 2 * scalingX, 6 * scalingX * scalingX)
+                myGP.AddLine(0, 10 * scalingX, 1 * scalingX, 10 * scalingX)
+                myGP.AddLine(1 * scalingX, 10 * scalingX, 1 * scalingX, 6 * scalingX)
+                myGP.AddLine(1 * scalingX, 6 * scalingX, 2 * scalingX, 6 * scalingX)
                 myGP.AddLine(2 * scalingX, 6 * scalingX, 2 * scalingX, 5 * scalingX)
                 myGP.AddLine(2 * scalingX, 5 * scalingX, 3 * scalingX, 5 * scalingX)
                 myGP.AddLine(3 * scalingX, 5 * scalingX, 3 * scalingX, 3 * scalingX)
