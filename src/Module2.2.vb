@@ -2656,7 +2656,7 @@ Partial Module Module2
         myCountries(252).capitalsX = 3224
         myCountries(252).capitalsY = 1713
         myCountries(253).administeredBy = "USA"
-        myCountries(253).Capital = "Seattle"
+        myCountries(253).Capital = "Olympia"
         myCountries(253).centerX = 2166
         myCountries(253).centerY = 1369
         myCountries(253).Colour = -2332230
