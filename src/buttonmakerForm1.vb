@@ -1095,8 +1095,10 @@ Public Class buttonmakerForm1
                 Catch ex As Exception
                     Throw
                 Finally
-                    objwriter.Close()
-                    objwriter.Dispose()
+                    If objwriter IsNot Nothing Then
+                        objwriter.Close()
+                        objwriter.Dispose()
+                    End If
                 End Try
             End If
         Loop
@@ -1174,6 +1176,7 @@ Public Class buttonmakerForm1
         ' myHSBColor.
         myHSBColor = mycoltool.HSBToLong(CLng(myHue1), CLng(mySat), CLng(myBrt))
 
+        drawSliders()
         findSliderPositions()
 
         redrawPreset(myPresetSelect, True)
@@ -1210,6 +1213,7 @@ Public Class buttonmakerForm1
         Using tmpBrush As New SolidBrush(Color.FromArgb(75, 0, 255, 0))
             g2.FillRectangle(tmpBrush, 0, 0, 120 * scalingX, 60 * scalingX)
         End Using
+        g2.Dispose()
         texturePicArray(myTextureType).Image = newTexturePicArrayImage
         oldTexturePicArrayNum = myTextureType
 
@@ -1242,6 +1246,7 @@ Public Class buttonmakerForm1
         Using tmpBrush As New SolidBrush(Color.FromArgb(75, 0, 255, 0))
             g2.FillRectangle(tmpBrush, 0, 0, 120 * scalingX, 60 * scalingX)
         End Using
+        g2.Dispose()
         shapePicArray(myShapeType).Image = newShapePicArrayImage
         oldShapePicArrayNum = myShapeType
 
@@ -1267,6 +1272,7 @@ Public Class buttonmakerForm1
         End Using
         bevelPicArray(myBevelType).Image = newBevelPicArrayImage
         oldBevelPicArrayNum = myBevelType
+        g2.Dispose()
         'redo buttons
         For i = 0 To 6
             Dim preview As Image = DrawButton("Button " & i.ToString, False)
@@ -1292,6 +1298,7 @@ Public Class buttonmakerForm1
         Using tmpBrush As New SolidBrush(Color.FromArgb(75, 0, 255, 0))
             g2.FillRectangle(tmpBrush, 0, 0, 120 * scalingX, 60 * scalingX)
         End Using
+        g2.Dispose()
         bevelPicArray(myBevelType).Image = newBevelPicArrayImage
         oldBevelPicArrayNum = myBevelType
 
@@ -1377,15 +1384,15 @@ Public Class buttonmakerForm1
                 PictureBox3.Left = CInt(PictureBox4.Left - (8 * scalingX))
             Else
                 PictureBox3.Left = CInt(PictureBox3.Left + (e.X - msngX))
-                ' At scalingX 1 the multiplier is 360 / 171 ≈ 2.105, so a knob at Left 115 gives
-                ' (115 − 29) × 2.105 ≈ 181.
-                multi = CSng((360) / (171.0 * scalingX)) 'multiplier
-                myHue1 = CLng(((PictureBox3.Left - (29 * scalingX)) * multi))
                 PictureBox8.Invalidate()
                 ' DoEvents lets the track repaint while the button is still held. It pumps
                 ' messages, so further mouse events can run inside this handler.
                 Application.DoEvents()
             End If
+            ' At scalingX 1 the multiplier is 360 / 171 ≈ 2.105, so a knob at Left 115 gives
+            ' (115 − 29) × 2.105 ≈ 181.
+            multi = CSng((360) / (171.0 * scalingX)) 'multiplier
+            myHue1 = CLng(((PictureBox3.Left - (29 * scalingX)) * multi))
         End If
     End Sub
 
@@ -1411,11 +1418,11 @@ Public Class buttonmakerForm1
                 PictureBox4.Left = CInt(PictureBox3.Left + (8 * scalingX))
             Else
                 PictureBox4.Left = CInt(PictureBox4.Left + (e.X - msngX))
-                multi = CSng((360) / (171.0 * scalingX)) 'multiplier
-                myHue2 = CLng(((PictureBox4.Left - (29 * scalingX)) * multi))
                 PictureBox8.Invalidate()
                 Application.DoEvents()
             End If
+            multi = CSng((360) / (171.0 * scalingX)) 'multiplier
+            myHue2 = CLng(((PictureBox4.Left - (29 * scalingX)) * multi))
         End If
     End Sub
 
@@ -1444,15 +1451,15 @@ Public Class buttonmakerForm1
                 PictureBox5.Left = CInt(PictureBox5.Left + (e.X - msngX))
                 PictureBox9.Invalidate()
                 Application.DoEvents()
-                multi = CSng((100) / (171 * scalingX)) 'multiplier
-                mySat = CLng(((PictureBox5.Left - (229 * scalingX)) * multi))
-                ' Saturation feeds myHSBColor, so it is rebuilt before drawSliders and
-                ' findSliderPositions, which both read it. findSliderPositions also moves this
-                ' knob to the position its rounded value maps back to.
-                myHSBColor = mycoltool.HSBToLong(CLng(myHue1), CLng(mySat), CLng(myBrt))
-                drawSliders()
-                findSliderPositions()
             End If
+            multi = CSng((100) / (171 * scalingX)) 'multiplier
+            mySat = CLng(((PictureBox5.Left - (229 * scalingX)) * multi))
+            ' Saturation feeds myHSBColor, so it is rebuilt before drawSliders and
+            ' findSliderPositions, which both read it. findSliderPositions also moves this
+            ' knob to the position its rounded value maps back to.
+            myHSBColor = mycoltool.HSBToLong(CLng(myHue1), CLng(mySat), CLng(myBrt))
+            drawSliders()
+            findSliderPositions()
         End If
     End Sub
 
@@ -1481,12 +1488,12 @@ Public Class buttonmakerForm1
                 PictureBox6.Left = CInt(PictureBox6.Left + (e.X - msngX))
                 PictureBox10.Invalidate()
                 Application.DoEvents()
-                multi = CSng((100) / (171 * scalingX)) 'multiplier
-                myBrt = CLng(((PictureBox6.Left - (427 * scalingX)) * multi))
-                myHSBColor = mycoltool.HSBToLong(CLng(myHue1), CLng(mySat), CLng(myBrt))
-                drawSliders()
-                findSliderPositions()
             End If
+            multi = CSng((100) / (171 * scalingX)) 'multiplier
+            myBrt = CLng(((PictureBox6.Left - (427 * scalingX)) * multi))
+            myHSBColor = mycoltool.HSBToLong(CLng(myHue1), CLng(mySat), CLng(myBrt))
+            drawSliders()
+            findSliderPositions()
         End If
     End Sub
 
@@ -1514,19 +1521,19 @@ Public Class buttonmakerForm1
 
                 PictureBox11.Invalidate()
                 Application.DoEvents()
-                ' Maps the knob offset onto alpha 0 to 255. The clamps below keep myOpa inside the
-                ' range Color.FromArgb accepts in drawSliders.
-                multi = CSng((255) / (171 * scalingX))
-                myOpa = CLng(((PictureBox7.Left - (627 * scalingX)) * multi))
-                If myOpa > 255 Then
-                    myOpa = 255
-                End If
-                If myOpa < 0 Then
-                    myOpa = 0
-                End If
-                ' Opacity is not part of myHSBColor, so only the strips are redrawn.
-                drawSliders()
             End If
+            ' Maps the knob offset onto alpha 0 to 255. The clamps below keep myOpa inside the
+            ' range Color.FromArgb accepts in drawSliders.
+            multi = CSng((255) / (171 * scalingX))
+            myOpa = CLng(((PictureBox7.Left - (627 * scalingX)) * multi))
+            If myOpa > 255 Then
+                myOpa = 255
+            End If
+            If myOpa < 0 Then
+                myOpa = 0
+            End If
+            ' Opacity is not part of myHSBColor, so only the strips are redrawn.
+            drawSliders()
         End If
     End Sub
 
@@ -1557,8 +1564,9 @@ Public Class buttonmakerForm1
     End Sub
 
     ''' <summary>
-    ''' Paints the four slider strips as one-pixel columns, each drawn with the current opacity, so
-    ''' the strips show translucency as well as colour.
+    ''' Paints the four slider strips as one-pixel columns. The colour strips are drawn with the
+    ''' current opacity and the opacity strip ramps from clear to opaque, so the strips show
+    ''' translucency as well as colour.
     ''' </summary>
     Private Sub drawSliders()
         Dim multi As Single
@@ -1627,9 +1635,9 @@ Public Class buttonmakerForm1
                     g2.Clear(Color.FromArgb(255, 32, 32, 32))
                     j = .Hue(myHSBColor)
                     For i = 0 To CInt(171 * scalingX)
-                        tmpHSB = .HSBToLong(j, CInt(i * satMulti), l)
+                        tmpHSB = .HSBToLong(j, k, l)
                         tmpColLong = .HSBToRGB(tmpHSB)
-                        tmpPen = New Pen(Color.FromArgb(CInt(myOpa), CInt(.red(tmpColLong)), CInt(.green(tmpColLong)), CInt(.blue(tmpColLong))), 1)
+                        tmpPen = New Pen(Color.FromArgb(CInt(Math.Min(255, i * 255 / (171 * scalingX))), CInt(.red(tmpColLong)), CInt(.green(tmpColLong)), CInt(.blue(tmpColLong))), 1)
                         g2.DrawLine(tmpPen, i, 0, i, 30)
                         tmpPen.Dispose()
                     Next i
@@ -2017,6 +2025,7 @@ Public Class buttonmakerForm1
         End Using
         shapePicArray(myShapeType).Image = newShapePicArrayImage
         oldShapePicArrayNum = myShapeType
+        g2.Dispose()
 
         oldBevelPicArrayImage = DirectCast(bevelPicArray(myBevelType).Image.Clone, Bitmap)
         newBevelPicArrayImage = DirectCast(bevelPicArray(myBevelType).Image.Clone, Bitmap)
@@ -2026,6 +2035,7 @@ Public Class buttonmakerForm1
         End Using
         bevelPicArray(myBevelType).Image = newBevelPicArrayImage
         oldBevelPicArrayNum = myBevelType
+        g2.Dispose()
 
         If oldTexturePicArrayNum <> -1 Then
             texturePicArray(oldTexturePicArrayNum).Image = oldTexturePicArrayImage
@@ -2041,7 +2051,7 @@ Public Class buttonmakerForm1
 
         g2.Dispose()
 
-        Label1.Text = myFontname
+        Label1.Text = myFontname & " " & CStr(myFontSize) & " pt"
         PictureBox12.BackColor = myFontFillCol
         Select Case myFontOtl
             Case True
