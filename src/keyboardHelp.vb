@@ -1,5 +1,7 @@
 Public Class keyboardHelp
 
+    Private fadedIn As Boolean = False
+
     Private Sub PictureBox1_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
         '' Set the "exit" button to pressed.
         PictureBox1.Image = My.Resources.Resources.help_exit_on
@@ -26,6 +28,8 @@ Public Class keyboardHelp
     End Sub
 
     Private Sub keyboardHelp_Activated(sender As Object, e As System.EventArgs) Handles MyBase.Activated
+        If fadedIn Then Exit Sub
+        fadedIn = True
         Dim i As Double
         For i = 0 To 1 Step 0.05
             With Me
