@@ -62,7 +62,9 @@ Public Class mainmenu
     ''' </summary>
     Public Function DPI(ByVal logPixelOrientation As Integer)
         Dim screenDC As IntPtr = CreateDC("DISPLAY", Nothing, Nothing, IntPtr.Zero)
-        Return GetDeviceCaps(screenDC, logPixelOrientation)
+        Dim result As Integer = GetDeviceCaps(screenDC, logPixelOrientation)
+        DeleteDC(screenDC)
+        Return result
     End Function
 
     <DllImport("Gdi32.dll")> _
@@ -70,6 +72,9 @@ Public Class mainmenu
     End Function
     <DllImport("Gdi32.dll")> _
   Private Shared Function CreateDC(ByVal lpszDriver As String, ByVal lpszDeviceName As String, ByVal lpszOutput As String, ByVal devMode As IntPtr) As IntPtr
+    End Function
+    <DllImport("Gdi32.dll")> _
+    Private Shared Function DeleteDC(ByVal hDC As IntPtr) As Boolean
     End Function
 
     Private Declare Function SHGetSpecialFolderPath Lib "SHELL32.DLL" Alias "SHGetSpecialFolderPathA" (ByVal hWnd As IntPtr, ByVal lpszPath As String, ByVal nFolder As Integer, ByVal fCreate As Boolean) As Boolean

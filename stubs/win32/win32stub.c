@@ -12,6 +12,8 @@ void *CreateDC(const char *driver, const char *device, const char *output, void 
 
 int GetDeviceCaps(void *dc, int index) { return (index == 88 || index == 90) ? 96 : 0; }
 
+int DeleteDC(void *dc) { return 1; }
+
 void *AddFontMemResourceEx(void *font, int size, void *reserved, int *fonts) {
     if (fonts) *fonts = 1;
     return (void *)1;
