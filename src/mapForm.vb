@@ -403,7 +403,7 @@ Public Class mapForm
             Else
                 myPrefix = "wm_colref2_"
             End If
-            If spritext <= 1080 Then
+            If spritext >= 1 And spritext <= 1080 Then
                 ' In each colour-reference tile every country is filled with its own colour, so
                 ' the pixel under the pointer identifies the country. The prefix picks the set
                 ' with or without states and provinces.
@@ -526,6 +526,8 @@ Public Class mapForm
                 myMapGraphics.DrawImage(mySrcBmp, Xpos, Ypos, sDestRect, GraphicsUnit.Pixel) 'draw sprite
             Next
         Next
+        mySrcBmpGraphics.Dispose()
+        mySrcBmp.Dispose()
 
         'Draw other on-screen information. 
         If isSmallCountry(mpIndexSelected) Then
@@ -930,7 +932,11 @@ Public Class mapForm
         PictureBox3.Image = My.Resources.cl_off
         cmX = myCountries(mpIndexSelected).centerX
         cmY = myCountries(mpIndexSelected).centerY
+        Dim highlightOn As Boolean = Timer2.Enabled
+        Timer2.Enabled = False
         drawMap()
+        PictureBox1.DrawToBitmap(mydestbmp, PictureBox1.DisplayRectangle)
+        Timer2.Enabled = highlightOn
     End Sub
 
     Private Sub PictureBox4_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBox4.MouseDown
