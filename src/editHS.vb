@@ -190,9 +190,13 @@ Public Class editHS
             Catch ex As Exception
                 Throw
             Finally
-                sr1.Close()
-                sr1.Dispose()
-                Kill(path)
+                If sr1 IsNot Nothing Then
+                    sr1.Close()
+                    sr1.Dispose()
+                End If
+                If IO.File.Exists(path) Then
+                    Kill(path)
+                End If
             End Try
         End If
         ' When no score file exists, a file holding only the nine region headers is written and
@@ -324,8 +328,12 @@ Public Class editHS
         Catch
             ' Any other error closes both streams and is not rethrown, so callers cannot tell the
             ' operation failed.
-            fsInput.Close()
-            fsOutput.Close()
+            If fsInput IsNot Nothing Then
+                fsInput.Close()
+            End If
+            If fsOutput IsNot Nothing Then
+                fsOutput.Close()
+            End If
         End Try
 
     End Sub
