@@ -35,6 +35,12 @@ Public Class OptionsTests
             .Wait(Function() Open(Of buttonmakerForm1)() IsNot Nothing AndAlso Open(Of buttonmakerForm1)().Visible).Act(
             Sub()
                 Dim maker As buttonmakerForm1 = Open(Of buttonmakerForm1)()
+                Assert.Equal(myFontname & " " & myFontSize & " pt", maker.Label1.Text)
+                ' a fast drag past the start of the opacity track still reads the knob's end
+                Raise(maker, "PictureBox7_MouseDown", Mouse(4, 4))
+                Raise(maker, "PictureBox7_MouseMove", Mouse(-400, 4))
+                Raise(maker, "PictureBox7_MouseUp", Mouse(-400, 4))
+                Assert.Equal(0L, myOpa)
                 Raise(maker, "shapePicArray_MouseUp", Mouse(1, 1), maker.shapePicArray(2))
                 Raise(maker, "texturePicArray_MouseUp", Mouse(1, 1), maker.texturePicArray(3))
                 Raise(maker, "bevelPicArray_MouseUp", Mouse(1, 1), maker.bevelPicArray(4))
