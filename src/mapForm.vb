@@ -419,7 +419,7 @@ Public Class mapForm
                     Dim t As Integer
                     ' Every entry is checked, so if two countries shared a colour the last would
                     ' win. newCountrySelected keeps its old value when nothing matches.
-                    For t = 0 To 342
+                    For t = 0 To NUMCOUNTRIES
                         If myCountries(t).Colour = newColor Then
                             newCountrySelected = t
                             myShpName = myCountries(t).name
