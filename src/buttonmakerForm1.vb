@@ -1634,9 +1634,10 @@ Public Class buttonmakerForm1
 
                     g2.Clear(Color.FromArgb(255, 32, 32, 32))
                     j = .Hue(myHSBColor)
+                    ' One colour for the whole opacity strip; only the alpha changes per column.
+                    tmpHSB = .HSBToLong(j, k, l)
+                    tmpColLong = .HSBToRGB(tmpHSB)
                     For i = 0 To CInt(171 * scalingX)
-                        tmpHSB = .HSBToLong(j, k, l)
-                        tmpColLong = .HSBToRGB(tmpHSB)
                         tmpPen = New Pen(Color.FromArgb(CInt(Math.Min(255, i * 255 / (171 * scalingX))), CInt(.red(tmpColLong)), CInt(.green(tmpColLong)), CInt(.blue(tmpColLong))), 1)
                         g2.DrawLine(tmpPen, i, 0, i, 30)
                         tmpPen.Dispose()
