@@ -22,10 +22,11 @@ gcc -shared -fPIC -o "$out/libwin32stub.so" stubs/win32/win32stub.c
 if [ "${1:-start}" = test ]; then
     runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
     # Mono's libgdiplus now and then aborts on a corrupted heap, or hangs in its crash reporter:
-    # a run that ends without the runner's summary is run once more.
+    # a run that ends without the runner's summary is run once more; a hung one is killed, as its
+    # crash reporter may not heed the first signal.
     for try in 1 2; do
         export HOME=$(mktemp -d)
-        xvfb-run -a -s "-screen 0 1280x1024x24" timeout 900 mono "$runner" \
+        xvfb-run -a -s "-screen 0 1280x1024x24" timeout -k 30 300 mono "$runner" \
             "$out/FlagScholar.Tests.dll" -noshadow -parallel none ${XUNIT_ARGS:-} | tee "$HOME/xunit.log" || true
         grep -q "TEST EXECUTION SUMMARY" "$HOME/xunit.log" && break
     done
