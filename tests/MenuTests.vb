@@ -89,7 +89,8 @@ Public Class MenuTests
         myGame = "mouse"
         Raise(eraser, "WriteHighScores2")
         Dim board As New HighscoreShow
-        Run(board, New Script().Wait(Function() board.Visible).Act(
+        ' Load fades the board in with DoEvents and starts Timer1 after that, so Close waits for the timer
+        Run(board, New Script().Wait(Function() board.Visible AndAlso board.Timer1.Enabled).Act(
             Sub()
                 Assert.Equal({"Bob", "Ann", Nothing}, CType(Field(board, "nameArray"), String()).Take(3))
                 Assert.Equal({"50", "30"}, CType(Field(board, "scoreArray"), String()).Take(2))
